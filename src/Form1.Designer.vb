@@ -87,6 +87,7 @@ Partial Class Form1
         Me.GamePicker.Name = "GamePicker"
         Me.GamePicker.Size = New System.Drawing.Size(286, 21)
         Me.GamePicker.TabIndex = 1
+        Me.GamePicker.Text = "garrysmod"
         '
         'SRCDSPath
         '
