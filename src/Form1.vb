@@ -90,6 +90,7 @@ Public Class Form1
                 ' Waits until the process has really ended before the button flips back to start.
                 Selected.WaitForExit()
             End If
+            Selected.Dispose()
             StartServer.Text = "Start Server"
             StartServer.ForeColor = Color.Black
             Running = False
@@ -121,6 +122,8 @@ Public Class Form1
         If Running = True Then
             ' Once the server has had its minute, checks repeat every 100 ms.
             IsAlive.Interval = 100
+            ' Drops the process object's cached state, so a server that has hung since the last check is seen.
+            Selected.Refresh()
             If Selected.HasExited = True Or Selected.Responding = False Then
                 ' Only a process that is still alive but hung needs killing before the relaunch.
                 If Selected.HasExited = False Then
@@ -128,6 +131,7 @@ Public Class Form1
                     Selected.WaitForExit()
 
                 End If
+                Selected.Dispose()
                 ProcID = Shell(CMDLine.Text, AppWinStyle.NormalNoFocus)
                 Selected = Process.GetProcessById(ProcID)
                 StartServer.Text = "Stop Server"
